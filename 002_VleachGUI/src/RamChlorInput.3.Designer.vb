@@ -1,0 +1,4 @@
+Partial Class RamChlorInput
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class XMLSchemaRamChlorOutput1
+End Class
