@@ -33,6 +33,8 @@ Public Class MIDImainAPP
         projectType = "None"
         ' Initialize Class to Access Data Set and Create Project Trees 
         projOrg = New ProjectOrg(mainTR, XmlSchemaProj11)
+        ' Mono's Application.Exit in the first run has closed and disposed the form: the program ends.
+        If IsDisposed Then End
         ' Node 0 is the root of the project list, and each project is a direct child of it.
         mainTR.Nodes(0).Expand()
         ' SET Control values for Projects View
@@ -123,6 +125,9 @@ Public Class MIDImainAPP
     End Sub
 
     Private Sub MIDImainAPP_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        ' Mono's Application.Exit raises Closing again; once closeproject has decided to exit, the
+        ' close goes ahead.
+        If closeFlag Then Exit Sub
         saveDIR()
         closeFlag = True
         ' Closing is always cancelled here. closeproject then ends the application only if
@@ -561,12 +566,15 @@ Public Class MIDImainAPP
     ''' </summary>
     Public Sub showActProject()
         ' Remove Page 1
+        ' Focus leaves the page first: Mono fails to remove a page that holds the focus.
+        mainTabCTL.Select()
         mainTabCTL.TabPages.RemoveAt(0)
         mainTabCTL.TabPages.Add(TPageActProj)
 
     End Sub
 
     Public Sub showMainProject()
+        mainTabCTL.Select()
         mainTabCTL.TabPages.RemoveAt(0)
         mainTabCTL.TabPages.Add(TPageProj)
     End Sub

@@ -577,6 +577,7 @@ Partial Public Class RamChlorInput
         Me.DataGrid5.PreferredRowHeight = 2
         Me.DataGrid5.Size = New System.Drawing.Size(785, 24)
         Me.DataGrid5.TabIndex = 3
+        Me.DataGrid5.TabStop = False
         '
         'Label3
         '
@@ -2386,6 +2387,7 @@ Partial Public Class RamChlorInput
         Me.DataGrid6.Name = "DataGrid6"
         Me.DataGrid6.Size = New System.Drawing.Size(785, 22)
         Me.DataGrid6.TabIndex = 0
+        Me.DataGrid6.TabStop = False
         '
         'RateConstBindingSource
         '
@@ -2418,7 +2420,6 @@ Partial Public Class RamChlorInput
         '
         Me.TYPEBindingSource.DataMember = "TYPE"
         Me.TYPEBindingSource.DataSource = Me.XsdSchemaREMFuelRef1
-        Me.TYPEBindingSource.Sort = "OrderSort"
         '
         'XsdSchemaREMFuelRef1
         '

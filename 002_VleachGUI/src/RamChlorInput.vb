@@ -22,6 +22,9 @@ Partial Public Class RamChlorInput
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        ' A form of its own binding context, as on .NET: under Mono an MDI child opened later
+        ' shares its parent's, and its bound boxes never show the project's values.
+        Me.BindingContext = New BindingContext
         projOrg = porg
         mdiForm = mdi
     End Sub
