@@ -391,8 +391,9 @@ Public Class MIDImainAPP
                 SaveFileDialog1.Title = "Save As ..."
                 SaveFileDialog1.InitialDirectory = System.Windows.Forms.Application.StartupPath & "\Projects"
                 SaveFileDialog1.DefaultExt = "rfl"
-                SaveFileDialog1.Filter = "Creates Project Folder\Project File|z.rfl"
+                SaveFileDialog1.Filter = "Creates Project Folder\Project File|*.rfl"
                 If SaveFileDialog1.ShowDialog <> DialogResult.OK Then Exit Sub
+                SaveFileDialog1.FileName = SaveFileDialog1.FileName.Replace("/", "\")
                 projFile = SaveFileDialog1.FileName
                 projFile = projFile.Remove(SaveFileDialog1.FileName.LastIndexOf("."), SaveFileDialog1.FileName.Length - SaveFileDialog1.FileName.LastIndexOf("."))
                 Directory.CreateDirectory(projFile)
@@ -514,6 +515,8 @@ Public Class MIDImainAPP
     Public Sub openProjFile()
         OpenFileDialog1.InitialDirectory = System.Windows.Forms.Application.StartupPath & "\Projects"
         If OpenFileDialog1.ShowDialog <> DialogResult.OK Then Exit Sub
+        ' Mono's dialogs answer with "/" paths; the name and folder are taken apart at "\".
+        OpenFileDialog1.FileName = OpenFileDialog1.FileName.Replace("/", "\")
 
         ' Get Project Title and Host Folder
         Dim projName As String
@@ -693,7 +696,7 @@ Public Class MIDImainAPP
                         ' Update Project Directory
                         projOrg.del(mainTR.SelectedNode.Parent.Index, mainTR.SelectedNode.Index)
                         datarow.Delete()
-                        mainTR.Nodes.Remove(mainTR.SelectedNode)
+                        mainTR.SelectedNode.Remove()
                         Exit Sub
                     End If
                 Next
@@ -751,7 +754,7 @@ Public Class MIDImainAPP
                         ' Update Project Directory
                         projOrg.del(mainTR.SelectedNode.Parent.Index, mainTR.SelectedNode.Index)
                         datarow.Delete()
-                        mainTR.Nodes.Remove(mainTR.SelectedNode)
+                        mainTR.SelectedNode.Remove()
                         ' The removal is committed at once, so a later row scan does not meet the
                         ' deleted row.
                         XmlSchemaProj11.AcceptChanges()

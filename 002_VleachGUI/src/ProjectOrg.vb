@@ -108,7 +108,7 @@ Public Class ProjectOrg
     End Function
     Public Sub del(ByVal rootIDX As Integer, ByVal itemIDX As Integer)
         ' Only the pathTree node is removed. The ds1 row and the MainTREE entry stay.
-        Me.pathTree.Nodes.Remove(Me.pathTree.Nodes(rootIDX).Nodes(itemIDX))
+        Me.pathTree.Nodes(rootIDX).Nodes(itemIDX).Remove()
     End Sub
     Public Sub addProject(ByVal filename As String, ByVal projname As String, ByVal type As String)
         Dim strArray(2) As String

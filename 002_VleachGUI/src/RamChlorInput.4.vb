@@ -217,7 +217,7 @@ Partial Public Class RamChlorInput
         PictureBox1.Select()
         Me.BindingContext(XmlSchemaRemFuelINIT2).EndCurrentEdit()
         Dim path As String = projOrg.actPath
-        Dim fs As IO.Stream = New IO.FileStream(path, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
+        Dim fs As IO.Stream = New IO.FileStream(path, IO.FileMode.Create, IO.FileAccess.Write)
         XmlSchemaRemFuelINIT2.WriteXml(fs)
         fs.Close()
 
@@ -368,7 +368,7 @@ Partial Public Class RamChlorInput
         End Try
     End Sub
     Sub resetDBVal(ByVal TB As TextBox, ByVal id As Integer, ByVal Family As String, ByVal zone As Integer, ByVal time As Integer)
-        For Each Line As XMLSchemaRemFuelINIT.RateConstRow In XmlSchemaRamChlorINIT1.Tables("RateConst").Rows
+        For Each Line As XMLSchemaRemFuelINIT.RateConstRow In XmlSchemaRemFuelINIT2.Tables("RateConst").Rows
             If Line.Component = id And Line.Family = Family And Line.Zone = zone And Line.TimePeriod = time Then
                 TB.Text = Line.RateConstant
             End If

@@ -302,7 +302,7 @@ Partial Public Class RamChlorInput
             End If
             ' This selects the new compound in the list. It relies on ValueMember being "ID",
             ' which the link handlers restore after changing it.
-            ListBox1.SelectedValue = j + 1
+            ListBox1.SelectedValue = CLng(j + 1)
         End If
 
 
