@@ -352,6 +352,9 @@ Public Class MIDImainAPP
 
                     'refresh toolbar to match project
                     MenuItem26.Enabled = True
+                    ' Maximized only now: Mono shows a maximized child's menu as a copy of this one,
+                    ' taken when it is maximized.
+                    tempform.WindowState = FormWindowState.Maximized
 
                 Catch ex As Exception
                     MsgBox(ex.Message, , "Remfuel Error")
@@ -799,7 +802,8 @@ Public Class MIDImainAPP
                 folderPath = System.Windows.Forms.Application.StartupPath & "\Projects"
 
         End Select
-        Process.Start("IEXPLORE.EXE", folderPath)
+        ' Quoted and without the closing backslash, which Mono's argument parser takes for an escape.
+        Process.Start("IEXPLORE.EXE", Chr(34) & folderPath.TrimEnd("\"c) & Chr(34))
     End Sub
 
     Private Sub mainTR_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles mainTR.AfterSelect
@@ -833,7 +837,7 @@ Public Class MIDImainAPP
         End If
         Dim str1 As String
         str1 = Label8.Text
-        Process.Start("IEXPLORE.EXE", str1)
+        Process.Start("IEXPLORE.EXE", Chr(34) & str1.TrimEnd("\"c) & Chr(34))
     End Sub
 
 

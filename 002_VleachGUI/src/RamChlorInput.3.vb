@@ -2452,7 +2452,6 @@ Partial Public Class RamChlorInput
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "RamChlorInput"
         Me.Text = "REMFuel Model Parameters"
-        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()
         Me.Panel10.ResumeLayout(False)

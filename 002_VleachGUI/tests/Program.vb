@@ -28,6 +28,7 @@ Public Class ProgramFolder
         Dim list As New VleachGUI.XMLSchemaProj1
         For Each name As String In names
             Dim folder As String = ProjectFolder(name)
+            If Directory.Exists(folder) Then Directory.Delete(folder, True)
             Directory.CreateDirectory(folder)
             File.Copy(Path.Combine(Application.StartupPath, "SystemFiles", "SysProjStart.rfl"), Path.Combine(folder, name & ".rfl"), True)
             list.Project.Rows.Add("Remfuel", name, folder)

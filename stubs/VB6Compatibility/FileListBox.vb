@@ -31,7 +31,7 @@ Public Class FileListBox
         End Set
     End Property
 
-    Public Overrides Sub Refresh()
+    Public Shadows Sub Refresh()
         Items.Clear()
         If _path <> "" AndAlso Directory.Exists(_path) Then
             Dim names As New SortedSet(Of String)(StringComparer.OrdinalIgnoreCase)

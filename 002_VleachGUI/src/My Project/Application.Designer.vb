@@ -9,6 +9,9 @@ Namespace My
             Me.IsSingleInstance = False
             Me.EnableVisualStyles = True
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+            ' As on .NET, an error that an event handler leaves is shown and the program goes on
+            ' (Mono would end it): Mono can't start a .BAT, for one.
+            AddHandler Global.System.Windows.Forms.Application.ThreadException, Sub(sender, e) MsgBox(e.Exception.Message, MsgBoxStyle.Critical, "Error")
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
