@@ -130,7 +130,7 @@ Public Class MIDImainAPP
         If closeFlag Then Exit Sub
         saveDIR()
         closeFlag = True
-        ' Closing is always cancelled here. closeproject then ends the application only if
+        ' A first close request is cancelled here. closeproject then ends the application only if
         ' closeFlag is still True, so closeFlag must be set before that call. saveDIR runs first,
         ' so the project list is written even when the user then cancels the close.
         e.Cancel = True
