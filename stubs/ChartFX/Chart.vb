@@ -221,6 +221,11 @@ Public Class Chart
         If high <= low Then high = low + If(axis.LogBase > 0, low, 1)
     End Sub
 
+    ''' <summary>A series' colour: its own where set, else the palette's.</summary>
+    Private Function SeriesColor(ByVal s As Integer) As Color
+        Return If(Series(s).Color.IsEmpty, Palette(s Mod Palette.Length), Series(s).Color)
+    End Function
+
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         Dim g As Graphics = e.Graphics
         g.Clear(BackColor)
@@ -263,7 +268,7 @@ Public Class Chart
         g.SetClip(area)
         For s As Integer = 0 To names.Count - 1
             If Not shown(s) Then Continue For
-            Dim color As Color = If(Series(s).Color.IsEmpty, Palette(s Mod Palette.Length), Series(s).Color)
+            Dim color As Color = SeriesColor(s)
             Dim previous As PointF? = Nothing
             Using pen As New Pen(color, Math.Max(LineWidth, 1))
                 For p As Integer = 0 To xs(s).Length - 1
@@ -288,7 +293,7 @@ Public Class Chart
         Dim legendY As Single = area.Top
         For s As Integer = 0 To names.Count - 1
             If Not shown(s) Then Continue For
-            Using b As New SolidBrush(If(Series(s).Color.IsEmpty, Palette(s Mod Palette.Length), Series(s).Color))
+            Using b As New SolidBrush(SeriesColor(s))
                 g.FillRectangle(b, area.Right + 10, legendY + 3, 12, 8)
             End Using
             g.DrawString(names(s), Font, Brushes.Black, area.Right + 26, legendY)
