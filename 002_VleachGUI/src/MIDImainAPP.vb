@@ -538,8 +538,9 @@ Public Class MIDImainAPP
             With XmlSchemaProj11
                 For Each datarow In .Tables(0).Rows
                     ' Columns are 0 = type, 1 = name, 2 = folder. A project already in the list is
-                    ' selected and reopened instead of being added a second time.
-                    If (datarow(0) = "Remfuel") And (datarow(1) = projName) And (datarow(2) = projFolder) Then
+                    ' selected and reopened instead of being added a second time. The stored folder is
+                    ' compared in the all-backslash form of the dialog's answer.
+                    If (datarow(0) = "Remfuel") And (datarow(1) = projName) And (CStr(datarow(2)).Replace("/", "\") = projFolder) Then
                         'Attempt to open created project
                         For Each projNode In Me.mainTR.Nodes(0).Nodes
                             If projNode.Text = projName Then
@@ -811,7 +812,7 @@ Public Class MIDImainAPP
         Me.XmlSchemaProj11.AcceptChanges()
         Dim datarow As DataRow
         Select Case mainTR.SelectedNode.Text
-            Case "Remfuel Projects"
+            Case "REMFuel Projects"
                 Label7.Text = ""
                 Label8.Text = ""
             Case Else

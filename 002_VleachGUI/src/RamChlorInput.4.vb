@@ -320,7 +320,7 @@ Partial Public Class RamChlorInput
         file = projOrg.actFlderPath & "\" & projOrg.actName & ".BAT"
         ' The UI thread blocks until the batch exits. The completion message appears whatever the
         ' solver's result.
-        Process.Start(file).WaitForExit()
+        Process.Start("cmd", "/c " & Chr(34) & file & Chr(34)).WaitForExit()
         MsgBox("REMFuel Model Simulation has completed", MsgBoxStyle.OkOnly, "REMChlor Model")
 
     End Sub
@@ -350,7 +350,8 @@ Partial Public Class RamChlorInput
         If senders = "Me" Then
             senders = "Me1"
             e.Cancel = True
-            mdiForm.closeproject()
+            ' Handed on after this close returns: Mono's close box still uses the form.
+            mdiForm.BeginInvoke(New MethodInvoker(AddressOf mdiForm.closeproject))
             Exit Sub
         End If
     End Sub
@@ -359,7 +360,7 @@ Partial Public Class RamChlorInput
         XmlSchemaRamChlorINIT1.AcceptChanges()
         Dim fs As IO.Stream = Nothing
         Try
-            fs = New IO.FileStream(newFileName, IO.FileMode.OpenOrCreate)
+            fs = New IO.FileStream(newFileName, IO.FileMode.Create)
             XmlSchemaRemFuelINIT2.WriteXml(fs)
             fs.Close()
         Catch ex As Exception

@@ -559,6 +559,7 @@ Public Class RamChlorOuput
 
     Private Sub CheckedListBox1_ItemCheck(ByVal sender As System.Object, _
               ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles CheckedListBox1.ItemCheck
+        If setCheck Then Exit Sub
         Try
             If RadioButton1.Checked Then
                 setDataChecked(Chart1, CheckedListBox1.SelectedIndex)

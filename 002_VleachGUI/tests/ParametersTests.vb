@@ -150,6 +150,16 @@ Public Class ParametersTests
             Table(form, "REMFuel").Rows(0)("gamma") = 3.0
             Answering(Sub() window.MenuItem17.PerformClick(), Press(DialogResult.OK))
             Assert.Contains("<gamma>3</gamma>", IO.File.ReadAllText(file))
+            ' The form's own close box hands on to Close Project.
+            form = OpenProject(window, 0)
+            Table(form, "REMFuel").Rows(0)("gamma") = 4.0
+            Answering(Sub()
+                          form.Close()
+                          While Not form.IsDisposed
+                              Application.DoEvents()
+                          End While
+                      End Sub, Press(DialogResult.No))
+            Assert.Equal("None", window.projectType)
         End Using
     End Sub
 
@@ -158,9 +168,12 @@ Public Class ParametersTests
         Using window As VleachGUI.MIDImainAPP = StartWith("Alpha")
             Dim form As VleachGUI.RamChlorInput = OpenProject(window, 0)
             Table(form, "REMFuel").Rows(0)("gamma") = 5.0
+            Directory.CreateDirectory(ProgramFolder.ProjectFolder("Site B"))
+            File.WriteAllText(ProgramFolder.ProjectFolder("Site B") & "Site B.rfl", New String(" "c, 20000) & "old")
             Answering(Sub() window.MenuItem7.PerformClick(),
                       Sub(f) TypeFileName(f, Application.StartupPath & "/Projects/Site B.rfl"))
             Assert.Contains("<gamma>5</gamma>", File.ReadAllText(ProgramFolder.ProjectFolder("Site B") & "Site B.rfl"))
+            Assert.EndsWith("</XMLSchemaRemFuelINIT>", File.ReadAllText(ProgramFolder.ProjectFolder("Site B") & "Site B.rfl").TrimEnd())
             Assert.Equal("Site B", window.projOrg.actName)
             Assert.Equal("Site B", window.mainTR.Nodes(0).Nodes(1).Text)
         End Using

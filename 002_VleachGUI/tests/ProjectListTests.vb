@@ -30,6 +30,8 @@ Public Class ProjectListTests
             window.mainTR.SelectedNode = window.mainTR.Nodes(0).Nodes(1)
             Assert.Equal("Beta", window.Label7.Text)
             Assert.Equal(ProgramFolder.ProjectFolder("Beta"), window.Label8.Text)
+            window.mainTR.SelectedNode = window.mainTR.Nodes(0)
+            Assert.Equal("", window.Label8.Text)
         End Using
     End Sub
 
@@ -71,6 +73,10 @@ Public Class ProjectListTests
             Assert.Equal(New String() {"Alpha", "Outside"}, Names(window))
             Assert.Equal("Outside", window.projOrg.actName)
             Assert.Equal("21", window.RamForm.TextBox2.Text)
+            ' A project already in the list is opened, not added again.
+            Answering(Sub() window.MenuItem21.PerformClick(), Sub(f) TypeFileName(f, Application.StartupPath & "/Projects/Alpha/Alpha.rfl"))
+            Assert.Equal(New String() {"Alpha", "Outside"}, Names(window))
+            Assert.Equal("Alpha", window.projOrg.actName)
         End Using
     End Sub
 

@@ -1,15 +1,13 @@
 <Collection("program")>
 Public Class RunTests
 
-    ''' <summary>Runs a project's batch with the stand-in for the command interpreter, as the README says.</summary>
-    Private Shared Sub RunBatch(ByVal batch As String)
+    ''' <summary>Puts stubs/bin first on PATH, as the README's start command does.</summary>
+    Private Shared Sub FindTheStandIns()
         Dim root As String = AppDomain.CurrentDomain.BaseDirectory
         While Not Directory.Exists(Path.Combine(root, "stubs"))
             root = Path.GetDirectoryName(root.TrimEnd("/"c))
         End While
-        Using run As Process = Process.Start(New ProcessStartInfo("sh", """" & Path.Combine(root, "stubs", "bin", "cmd") & """ """ & batch & """") With {.UseShellExecute = False})
-            run.WaitForExit()
-        End Using
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(root, "stubs", "bin") & ":" & Environment.GetEnvironmentVariable("PATH"))
     End Sub
 
     Private Shared Function Node(ByVal window As VleachGUI.MIDImainAPP, ByVal ParamArray path() As Integer) As TreeNode
@@ -30,12 +28,10 @@ Public Class RunTests
             Assert.Equal(New String() {"Source Zone Input Parameters"}, Titles.ToArray())
             Assert.False(File.Exists(folder & "Alpha.inp"))
             form.XmlSchemaRemFuelINIT2.Tables("REMFuel").Rows(0)("t1") = 5.0
-            ' Mono can't start the batch itself.
-            Assert.Throws(Of ComponentModel.Win32Exception)(Sub() form.RunRamChlor())
+            FindTheStandIns()
+            Answering(Sub() form.RunRamChlor(), Press(DialogResult.OK))
+            Assert.Equal(New String() {"REMChlor Model"}, Titles.ToArray())
             Assert.Contains("REMFuel_FTRN.exe" & Chr(34) & "<", File.ReadAllText(folder & "Alpha.BAT"))
-            RunBatch(folder & "Alpha.BAT")
-
-            window.FileListBox1.Refresh()
             Assert.Equal(New Object() {"Alpha.inp", "Alpha.out", "Discharge.csv", "REMFuel.csv"}, window.FileListBox1.Items.Cast(Of Object).ToArray())
             window.actProjTREE.SelectedNode = Node(window, 1, 0)
             window.FileListBox1.SelectedIndex = 1
@@ -52,9 +48,18 @@ Public Class RunTests
             Dim expected As String = File.ReadAllLines(folder & "REMFuel.csv").First(Function(l) l.StartsWith("20.000,41.000,0.000,0.000,"))
             Assert.Equal(Double.Parse(expected.Split(","c)(4), Globalization.CultureInfo.InvariantCulture), rows.Rows(2)("Benzene"))
             Assert.True(CDbl(rows.Rows(0)("Benzene")) > CDbl(rows.Rows(20)("Benzene")))
+            ' Unticking a series hides it in the chosen data set only.
+            view.CheckedListBox1.SelectedIndex = 2
+            view.CheckedListBox1.SetItemChecked(2, False)
             view.RadioButton3.Checked = True
             Assert.Equal(21, view.XmlSchemaRamChlorOutput11.Tables("Output1").Rows.Count)
             Assert.True(view.Chart3.Visible)
+            Assert.True(view.CheckedListBox1.GetItemChecked(2))
+            view.CheckedListBox1.SelectedIndex = 0
+            view.CheckedListBox1.SetItemChecked(0, False)
+            view.RadioButton1.Checked = True
+            Assert.Equal(New Boolean() {True, False}, New Boolean() {view.Chart1.Series(0).Visible, view.Chart1.Series(2).Visible})
+            Assert.Equal(New Boolean() {True, False}, New Boolean() {view.CheckedListBox1.GetItemChecked(0), view.CheckedListBox1.GetItemChecked(2)})
             view.Close()
         End Using
     End Sub
