@@ -10,8 +10,10 @@ Module StartModule1
         Try
             file = CmdArgs(0)
             exportEXCEL()
-        Catch ex As Exception
+        Catch ex As IndexOutOfRangeException
             MsgBox("Requires FilePath Argument")
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         System.Windows.Forms.Application.Exit()
     End Sub
@@ -40,7 +42,7 @@ Module StartModule1
                 With wss
                     .Visible = True
                 End With
-                b = New FileStream(file, FileMode.Open)
+                b = New FileStream(file, FileMode.Open, FileAccess.Read)
                 r = New StreamReader(b)
                 st = r.ReadLine
                 st = Trim(st)
@@ -65,6 +67,8 @@ Module StartModule1
                 While (st <> Nothing)
                     'put raw data into matrices/arrays
                     j = 0
+                    ' A shorter line leaves no values of the previous line behind.
+                    ReDim sa(d - 1)
                     For Each s In sa1
                         If (s.length > 0) Then
                             sa(j) = s
@@ -93,6 +97,7 @@ Module StartModule1
                 b.Close()
             Catch ex As Exception
                 MsgBox("Error when attempting to create Excel File")
+                If b IsNot Nothing Then b.Close()
                 wss = Nothing
                 app = Nothing
             End Try
