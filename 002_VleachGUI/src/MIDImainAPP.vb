@@ -324,7 +324,6 @@ Public Class MIDImainAPP
         Select Case type
             Case "Remfuel"
                 TPageActProj.ImageIndex = 1
-                projectType = "Remfuel"
                 ' Remove Tree Nodes and Repopulate
                 projOrg.ActProjTREE(actProjTREE, projOrg.retrievePath(mainTR.SelectedNode.Parent.Index, mainTR.SelectedNode.Index) & mainTR.SelectedNode.Text & ".rfl", "Remfuel")
                 showActProject()
@@ -340,6 +339,8 @@ Public Class MIDImainAPP
                     tempform.MdiParent = Me
                     startPanel.Visible = False
                     RamForm = tempform
+                    ' Set only once the input form exists, which closing the project uses.
+                    projectType = "Remfuel"
                     tempform.Show()
                     actProjTREE.Select()
                     FileListBox1.Path = projOrg.retrievePath(mainTR.SelectedNode.Parent.Index, mainTR.SelectedNode.Index)
@@ -443,6 +444,7 @@ Public Class MIDImainAPP
         Catch ex As Exception
             ' The stream is still Nothing if its constructor threw.
             If fileStreamobj IsNot Nothing Then fileStreamobj.Close()
+            MsgBox(ex.Message, , "Error")
         End Try
     End Sub
     ''' <summary>
@@ -718,6 +720,8 @@ Public Class MIDImainAPP
     Private Sub MenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
         'Save and close current project and close application 
         Me.closeproject()
+        ' A project left open means the user cancelled its close: the program stays.
+        If projectType = "Remfuel" Then Exit Sub
         saveDIR()
         Application.Exit()
 

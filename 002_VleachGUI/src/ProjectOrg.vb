@@ -46,6 +46,7 @@ Public Class ProjectOrg
             If fs IsNot Nothing Then
                 fs.Close()
             End If
+            MsgBox(ex.Message, , "Error")
         End Try
 
         ' The root nodes are added even when reading fails, because loadTree, addProject and
@@ -140,6 +141,7 @@ Public Class ProjectOrg
             If fs IsNot Nothing Then
                 fs.Close()
             End If
+            MsgBox(ex.Message, , "Error")
         End Try
     End Sub
 End Class

@@ -110,13 +110,13 @@ Partial Public Class RamChlorInput
         Try
             fs = New IO.FileStream(filename, IO.FileMode.Open)
             ' Clear runs only after the file opens, so a missing file leaves the dataset as it
-            ' was. A read failure after that point leaves it cleared or partly loaded, and no
-            ' error is shown.
+            ' was. A failure to open or read is handed on to the caller, which shows it.
             d.Clear()
             d.ReadXml(fs)
             fs.Close()
         Catch ex As Exception
             If fs IsNot Nothing Then fs.Close()
+            Throw
         End Try
     End Sub
     Sub LoadOuput()
@@ -128,7 +128,7 @@ Partial Public Class RamChlorInput
         Dim recarray(8)
         Dim jj
         Dim ReachString As String = projOrg.actFlderPath & "risk.out"
-        Dim R As IO.Stream = New IO.FileStream(ReachString, IO.FileMode.Open, IO.FileAccess.ReadWrite)
+        Dim R As IO.Stream = New IO.FileStream(ReachString, IO.FileMode.Open, IO.FileAccess.Read)
         Dim ReachReader As New IO.StreamReader(R)
         Dim str1 As String = ReachReader.ReadLine
         jj = 0
@@ -357,7 +357,7 @@ Partial Public Class RamChlorInput
     End Sub
 
     Public Sub SaveAS(ByVal newFileName As String)
-        XmlSchemaRamChlorINIT1.AcceptChanges()
+        XmlSchemaRemFuelINIT2.AcceptChanges()
         Dim fs As IO.Stream = Nothing
         Try
             fs = New IO.FileStream(newFileName, IO.FileMode.Create)
@@ -503,7 +503,8 @@ Partial Public Class RamChlorInput
     Private Sub TextBox57_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox57.Leave
         ' The bounds are inclusive, so 0 and 1 are accepted. Select returns focus to the box after
         ' the warning.
-        If TextBox57.Text > 1 Or TextBox57.Text < 0 Then
+        ' Text that is not a number is left to the binding, which keeps the stored value.
+        If IsNumeric(TextBox57.Text) AndAlso (TextBox57.Text > 1 Or TextBox57.Text < 0) Then
             MsgBox("Fraction Removed must be between 0 and 1", MsgBoxStyle.OkOnly, "Input Error")
             TextBox57.Select()
         End If
@@ -511,34 +512,34 @@ Partial Public Class RamChlorInput
 
     Private Sub TextBox2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox2.Leave
         ' Values below 1 are raised to 1.
-        If TextBox2.Text < 1 Then TextBox2.Text = 1
+        If IsNumeric(TextBox2.Text) AndAlso TextBox2.Text < 1 Then TextBox2.Text = 1
 
     End Sub
 
     Private Sub TextBox7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox7.Leave
-        If TextBox7.Text < 1 Then TextBox7.Text = 1
+        If IsNumeric(TextBox7.Text) AndAlso TextBox7.Text < 1 Then TextBox7.Text = 1
     End Sub
 
     Private Sub TextBox10_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox10.Leave
-        If TextBox10.Text < 1 Then TextBox10.Text = 1
+        If IsNumeric(TextBox10.Text) AndAlso TextBox10.Text < 1 Then TextBox10.Text = 1
     End Sub
 
     Private Sub TextBox13_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox13.Leave
-        If TextBox13.Text < 1 Then TextBox13.Text = 1
+        If IsNumeric(TextBox13.Text) AndAlso TextBox13.Text < 1 Then TextBox13.Text = 1
     End Sub
 
     Private Sub TextBox3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.Leave
         ' The value must be positive, so zero or less becomes 0.1.
-        If TextBox3.Text <= 0 Then TextBox3.Text = 0.1
+        If IsNumeric(TextBox3.Text) AndAlso TextBox3.Text <= 0 Then TextBox3.Text = 0.1
     End Sub
 
     Private Sub TextBox9_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox9.Leave
         ' Negative values become 0.
-        If TextBox9.Text < 0 Then TextBox9.Text = 0
+        If IsNumeric(TextBox9.Text) AndAlso TextBox9.Text < 0 Then TextBox9.Text = 0
     End Sub
 
     Private Sub TextBox12_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox12.Leave
-        If TextBox12.Text < 0 Then TextBox12.Text = 0
+        If IsNumeric(TextBox12.Text) AndAlso TextBox12.Text < 0 Then TextBox12.Text = 0
     End Sub
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

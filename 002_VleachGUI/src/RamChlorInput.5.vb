@@ -274,8 +274,8 @@ Partial Public Class RamChlorInput
                 Me.XmlSchemaRemFuelINIT2.Tables("Compound").Rows.Add(NewCompoundRow)
 
                 ' The loop has no exit test. It stops when Rows(i) runs past the last row and
-                ' throws, and the empty Catch swallows that. Any other exception while copying
-                ' also ends the copy silently, leaving only the rows copied so far.
+                ' throws, and the Catch swallows that. Any other exception while copying ends the
+                ' copy with its message shown, leaving only the rows copied so far.
                 i = 0
                 Try
                     Do
@@ -295,7 +295,7 @@ Partial Public Class RamChlorInput
                         i = i + 1
                     Loop
                 Catch ex As Exception
-
+                    If i < Me.XmlSchemaRemFuelINIT2.Tables("RateConst").Rows.Count Then MsgBox(ex.Message)
                 End Try
 
 
@@ -452,6 +452,7 @@ Partial Public Class RamChlorInput
             'Change focus
             TextBox65.Focus()
         End If
+        calcForm.Dispose()
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
@@ -474,6 +475,7 @@ Partial Public Class RamChlorInput
             'Change focus
             TextBox54.Focus()
         End If
+        calcForm.Dispose()
         ListBox1.ValueMember = "ID"
 
     End Sub
@@ -493,6 +495,7 @@ Partial Public Class RamChlorInput
             'Change focus
             TextBox55.Focus()
         End If
+        calcForm.Dispose()
         ListBox1.ValueMember = "ID"
 
     End Sub

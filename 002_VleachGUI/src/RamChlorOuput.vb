@@ -91,9 +91,10 @@ Public Class RamChlorOuput
             Chart1.AxisY.Gridlines = True
             Chart1.Titles(0).Text = "Concentration  vs. Distance at Time =" & Trim(ListBox1.SelectedItem) & " Years"
             Label2.Text = "Concentration  vs. Distance at Time =" & ListBox1.SelectedItem & " Years"
-            ' The Y/Z subtitle is kept only when either position is non-zero. Removing it when it
-            ' is absent is ignored.
+            ' The Y/Z subtitle is kept only when either position is non-zero: it is added when
+            ' absent, and removing it when it is absent is ignored.
             If (CDbl(ListBox2.SelectedItem) <> 0 Or CDbl(ListBox3.SelectedItem) <> 0) Then
+                If Chart1.Titles.Count < 2 Then Chart1.Titles.AddRange(New TitleDockable() {New TitleDockable})
                 Chart1.Titles(1).Text = "Y Direction = " & Trim(ListBox2.SelectedItem) & " Meters ; Z Direction = " & Trim(ListBox3.SelectedItem) & " Meters"
             Else
                 Try
@@ -217,7 +218,7 @@ Public Class RamChlorOuput
         Try
             ' Open File for reading
             fileName = projorg.actFlderPath & "variables.var"
-            fResults = New FileStream(fileName, FileMode.Open, FileAccess.ReadWrite)
+            fResults = New FileStream(fileName, FileMode.Open, FileAccess.Read)
             rResults = New StreamReader(fResults)
             Dim str3, str4, str2() As String
             str4 = rResults.ReadLine
@@ -308,7 +309,7 @@ Public Class RamChlorOuput
             ReDim MOL(8)
             fileName = projorg.actFlderPath & fileName & ".csv"
             ' Open File for reading
-            fResults = New FileStream(fileName, FileMode.Open, FileAccess.ReadWrite)
+            fResults = New FileStream(fileName, FileMode.Open, FileAccess.Read)
             rResults = New StreamReader(fResults)
 
             Dim str2 As String
@@ -396,8 +397,9 @@ Public Class RamChlorOuput
             rResults.Close()
             fResults.Close()
         Catch ex As Exception
-            rResults.Close()
-            fResults.Close()
+            ' Both are still Nothing if the file could not be opened.
+            If rResults IsNot Nothing Then rResults.Close()
+            If fResults IsNot Nothing Then fResults.Close()
             MsgBox("load ouput - " & ex.Message)
         End Try
     End Sub
@@ -562,12 +564,12 @@ Public Class RamChlorOuput
         If setCheck Then Exit Sub
         Try
             If RadioButton1.Checked Then
-                setDataChecked(Chart1, CheckedListBox1.SelectedIndex)
+                setDataChecked(Chart1, e.Index)
             ElseIf RadioButton2.Checked Then
-                setDataChecked(Chart2, CheckedListBox1.SelectedIndex)
+                setDataChecked(Chart2, e.Index)
             ElseIf RadioButton3.Checked Then
 
-                setDataChecked(Chart3, CheckedListBox1.SelectedIndex)
+                setDataChecked(Chart3, e.Index)
 
             End If
         Catch ex As Exception

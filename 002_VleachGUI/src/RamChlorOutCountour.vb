@@ -166,7 +166,7 @@ Public Class RamChlorOutCountour
         Dim myReader As StreamReader = Nothing
         Try
             fileName = projorg.actFlderPath & "variables.var"
-            myStream = New FileStream(fileName, FileMode.Open, FileAccess.ReadWrite)
+            myStream = New FileStream(fileName, FileMode.Open, FileAccess.Read)
             myReader = New StreamReader(myStream)
             Dim newLine As String = myReader.ReadLine()
             Dim carray() As String
@@ -339,7 +339,7 @@ Public Class RamChlorOutCountour
             ' and extension are added here.
             fileName = projorg.actFlderPath & fileName & ".csv"
             Dim newLine As String
-            myStream = New FileStream(fileName, FileMode.Open, FileAccess.ReadWrite)
+            myStream = New FileStream(fileName, FileMode.Open, FileAccess.Read)
             myReader = New StreamReader(myStream)
             Dim carray() As String
 
@@ -393,8 +393,8 @@ Public Class RamChlorOutCountour
             myReader.Close()
             myStream.Close()
         Catch ex As Exception
-            myReader.Close()
-            myStream.Close()
+            If myReader IsNot Nothing Then myReader.Close()
+            If myStream IsNot Nothing Then myStream.Close()
             MsgBox("load ouput" & ex.Message)
         End Try
     End Sub

@@ -18,6 +18,7 @@ Public Class RamInputFile
     ' FileMode.Create overwrites any existing file of the same name.
     Dim fs As New System.IO.FileStream(fileName, IO.FileMode.Create)
     Dim sw As New System.IO.StreamWriter(fs)
+    Try
 
         sw.WriteLine("***source zone parameters")
         sw.WriteLine("czero (g/l), tzeromass (kg), gamma, xremove, t1, t2")
@@ -127,10 +128,12 @@ Public Class RamInputFile
         sw.WriteLine("nt, tmin, tmax")
         sw.WriteLine(CStr(s2("nt")) & ", " & Db(s2("tMin")) & ", " & Db(s2("tMax")))
 
+    Finally
         ' Closing the writer first flushes its buffered text before the underlying stream is
-        ' closed.
+        ' closed, also when a value fails to convert.
         sw.Close()
         fs.Close()
+    End Try
 
     End Sub
     ''' <summary>
@@ -152,10 +155,10 @@ Public Class RamInputFile
 
     'translate double to string, add "." at end when there is no decimal point
     Function Db(ByVal val As Double) As String
-        ' The value is converted by the current culture's default formatting. For example, 5
-        ' becomes "5." and 2.5 stays "2.5", so every real carries a decimal point. Exponent forms
-        ' such as "1E-05" are left unchanged.
-        Dim s As String = val
+        ' The value is converted by the invariant culture's default formatting, whatever the
+        ' machine's culture. For example, 5 becomes "5." and 2.5 stays "2.5", so every real carries
+        ' a decimal point. Exponent forms such as "1E-05" are left unchanged.
+        Dim s As String = val.ToString(Globalization.CultureInfo.InvariantCulture)
         If (Not s.IndexOf("E") > 0) Then
             If (s.LastIndexOf(".") > 0) Then
                 Db = s

@@ -18,10 +18,12 @@ Public Class RemFuelInputFile
         ' FileMode.Create overwrites any existing file with the same name.
         Dim fs As New System.IO.FileStream(fileName, IO.FileMode.Create)
         Dim sr As New System.IO.StreamWriter(fs)
+        Try
         sr.WriteLine("***REMFuel GLOBAL VARIABLES **source zone parameters")
         sr.WriteLine("gamma, xremove, t1, t2")
         ' Each field goes through Db, which takes a Double. A DBNull or non-numeric field throws
-        ' InvalidCastException partway through writing, leaving a truncated file.
+        ' InvalidCastException partway through writing, leaving a truncated file, which the
+        ' Finally below still closes.
         sr.WriteLine(Db(inp("gamma")) & ", " & Db(inp("xremove")) & ", " & Db(inp("t1")) _
                                & ", " & Db(inp("t2")))
         sr.WriteLine("***source zone parameters")
@@ -146,10 +148,12 @@ Public Class RemFuelInputFile
             End Select
             it += 1
         Next
+        Finally
         ' Closing the writer flushes the buffered text; without it, the end of the file can be
-        ' lost.
+        ' lost. Both are closed also when a value fails to convert.
         sr.Close()
         fs.Close()
+        End Try
 
     End Sub
     ''' <summary>
@@ -171,10 +175,10 @@ Public Class RemFuelInputFile
     ''' <summary>
     ''' Formats a value so the model file always reads it as a real number. A string with no "E" and
     ''' no "." after its first character gets a trailing "." appended: 5 becomes "5.", 0.25 stays
-    ''' "0.25", and 1E-05 stays as it is. CStr follows the current culture.
+    ''' "0.25", and 1E-05 stays as it is. The point is used whatever the machine's culture.
     ''' </summary>
     Function Db(ByVal val As Double) As String
-        Dim st As String = CStr(val)
+        Dim st As String = val.ToString(Globalization.CultureInfo.InvariantCulture)
         If st.IndexOf("E") > 0 Then
             Return st
 

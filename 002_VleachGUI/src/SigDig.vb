@@ -114,12 +114,13 @@ Public Class SigDig
             stemp = stemp & Trim(Str(digits(k)))
             digits(k) = 0
         Next
-        tempN = CDbl(stemp)
+        ' Val reads the point whatever the machine's culture.
+        tempN = Conversion.Val(stemp)
         '
         '   If the remainder is > 0.5, then we should round up
         '   and carry over!
         '
-        If CDbl(stemp) > 0.5 Then
+        If tempN > 0.5 Then
             digits(rem_digit) = digits(rem_digit) + 1
             For k = rem_digit To 0 Step -1
                 If digits(k) > 9 Then
@@ -133,7 +134,7 @@ Public Class SigDig
             ' If 0.5, then we need to get a little fancy. Round up, if
             '  odd, and down if even.
             '
-        ElseIf CDbl(stemp) = 0.5 Then
+        ElseIf tempN = 0.5 Then
             If Not EvenOdd(digits(rem_digit)) Then
                 digits(rem_digit) = digits(rem_digit) + 1
                 For k = rem_digit To 0 Step -1

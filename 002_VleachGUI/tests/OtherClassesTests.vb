@@ -24,6 +24,31 @@ Public Class OtherClassesTests
         Assert.Equal("2, 2., 2.", lines(lines.Length - 1))
     End Sub
 
+    ' The model's input files and the rounding read and write reals with a point in any culture.
+    <Fact>
+    Public Sub RealsKeepTheirPointUnderACommaCulture()
+        Dim data As New VleachGUI.XMLSchemaRemFuelINIT
+        data.ReadXml(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SystemFiles", "SysProjStart.rfl"))
+        Dim files(1) As String
+        Dim rounded As Object = Nothing
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        For i As Integer = 0 To 1
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(If(i = 0, "en-US", "de-DE"))
+            Dim file As String = Path.GetTempFileName()
+            Try
+                Call New VleachGUI.RemFuelInputFile().WriteInp(data, file)
+                files(i) = IO.File.ReadAllText(file) & New VleachGUI.RamInputFile().Db(0.25)
+                rounded = New VleachGUI.SigDig().sigdig(1.25, 2)
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+                IO.File.Delete(file)
+            End Try
+        Next
+        Assert.Equal(files(0), files(1))
+        Assert.EndsWith("0.25", files(1))
+        Assert.Equal("01.2", rounded)
+    End Sub
+
     <Theory>
     <InlineData(2.47256, 2, "02.5", "2.5")>
     <InlineData(1.25, 2, "01.2", "1.2")>

@@ -40,6 +40,19 @@ Public Class ParametersTests
     End Sub
 
     <Fact>
+    Public Sub ACountBelowOneIsRaisedAndAClearedOneIsLeftToItsBinding()
+        Using window As VleachGUI.MIDImainAPP = StartWith("Alpha")
+            Dim form As VleachGUI.RamChlorInput = OpenProject(window, 0)
+            form.TextBox2.Text = "0"
+            Raise(form, "TextBox2_Leave", EventArgs.Empty)
+            Assert.Equal("1", form.TextBox2.Text)
+            form.TextBox2.Text = ""
+            Raise(form, "TextBox2_Leave", EventArgs.Empty)
+            Assert.Equal("", form.TextBox2.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheReactionTypeButtonsSetTheComponentsTypeAndLabels()
         Using window As VleachGUI.MIDImainAPP = StartWith("Alpha")
             Dim form As VleachGUI.RamChlorInput = OpenProject(window, 0)
@@ -142,6 +155,10 @@ Public Class ParametersTests
             Dim form As VleachGUI.RamChlorInput = OpenProject(window, 0)
             Table(form, "REMFuel").Rows(0)("gamma") = 2.0
             Answering(Sub() window.MenuItem17.PerformClick(), Press(DialogResult.Cancel))
+            Assert.Equal("Remfuel", window.projectType)
+            ' Exit, cancelled at the project's prompt, asks once and keeps the project open.
+            Answering(Sub() window.MenuItem18.PerformClick(), Press(DialogResult.Cancel))
+            Assert.Single(Titles)
             Assert.Equal("Remfuel", window.projectType)
             Answering(Sub() window.MenuItem17.PerformClick(), Press(DialogResult.No))
             Assert.Equal("None", window.projectType)

@@ -96,6 +96,20 @@ Public Class ProjectListTests
     End Sub
 
     <Fact>
+    Public Sub AProjectThatFailsToOpenLeavesNothingToClose()
+        ProgramFolder.WriteProjectList("Alpha")
+        Dim list As String = Path.Combine(Application.StartupPath, "SystemFiles", "ProjectDir.pds")
+        File.WriteAllText(list, File.ReadAllText(list).Replace("\", "/"))
+        Using window As New VleachGUI.MIDImainAPP
+            window.Show()
+            Answering(Sub() OpenProject(window, 0), Press(DialogResult.OK))
+            Assert.Equal(New String() {"Error"}, Titles.ToArray())
+            Assert.Equal("None", window.projectType)
+            window.MenuItem17.PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CutFromTheListKeepsTheFolderAndDeleteRemovesIt()
         Using window As VleachGUI.MIDImainAPP = StartWith("Alpha", "Beta", "Gamma")
             window.mainTR.SelectedNode = window.mainTR.Nodes(0).Nodes(0)

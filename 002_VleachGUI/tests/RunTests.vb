@@ -60,6 +60,13 @@ Public Class RunTests
             view.RadioButton1.Checked = True
             Assert.Equal(New Boolean() {True, False}, New Boolean() {view.Chart1.Series(0).Visible, view.Chart1.Series(2).Visible})
             Assert.Equal(New Boolean() {True, False}, New Boolean() {view.CheckedListBox1.GetItemChecked(0), view.CheckedListBox1.GetItemChecked(2)})
+            ' Ticking an item that is not the selected row shows that item's series only.
+            view.CheckedListBox1.SetItemChecked(2, True)
+            Assert.Equal(New Boolean() {True, True}, New Boolean() {view.Chart1.Series(0).Visible, view.Chart1.Series(2).Visible})
+            ' Y = 0 and Z = 0 drop the Y/Z subtitle; a Y off the axis brings it back.
+            Answering(Sub() view.ListBox2.SelectedIndex = 2)
+            Assert.Empty(Titles)
+            Assert.Equal("Y Direction = 10.000 Meters ; Z Direction = 0.000 Meters", view.Chart1.Titles(1).Text)
             view.Close()
         End Using
     End Sub

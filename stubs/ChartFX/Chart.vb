@@ -28,7 +28,7 @@ Public Class Chart
 
     Public ReadOnly Property AxisX As New Axis
     Public ReadOnly Property AxisY As New Axis
-    Public ReadOnly Property Titles As New TitleCollection
+    Public ReadOnly Property Titles As New List(Of TitleDockable)
     Public ReadOnly Property Series As SeriesCollection
     Public ReadOnly Property MenuBarObj As New CommandBar
     Public ReadOnly Property ToolBarObj As New CommandBar

@@ -148,38 +148,6 @@ Public Class SeriesCollection
     End Sub
 End Class
 
-''' <summary>The chart's titles; an index past the end adds titles up to it.</summary>
-Public Class TitleCollection
-    Implements IEnumerable(Of TitleDockable)
-
-    Private ReadOnly list As New List(Of TitleDockable)
-
-    Default Public ReadOnly Property Item(ByVal index As Integer) As TitleDockable
-        Get
-            While list.Count <= index
-                list.Add(New TitleDockable)
-            End While
-            Return list(index)
-        End Get
-    End Property
-
-    Public Sub AddRange(ByVal items() As TitleDockable)
-        list.AddRange(items)
-    End Sub
-
-    Public Sub RemoveAt(ByVal index As Integer)
-        list.RemoveAt(index)
-    End Sub
-
-    Public Function GetEnumerator() As IEnumerator(Of TitleDockable) Implements IEnumerable(Of TitleDockable).GetEnumerator
-        Return list.GetEnumerator()
-    End Function
-
-    Private Function GetEnumerator1() As Collections.IEnumerator Implements Collections.IEnumerable.GetEnumerator
-        Return list.GetEnumerator()
-    End Function
-End Class
-
 Public Class PointAttributes
     Public Property Color As Color = Color.Empty
 End Class
@@ -203,7 +171,7 @@ End Class
 Public Class LegendBox
     Public Property AutoSize As Boolean
     Public Property AutoContourLabels As Boolean
-    Public ReadOnly Property Titles As New TitleCollection
+    Public Property Titles As New List(Of TitleDockable)(New TitleDockable() {New TitleDockable})
 End Class
 
 Namespace Borders
