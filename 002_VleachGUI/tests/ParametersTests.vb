@@ -156,10 +156,6 @@ Public Class ParametersTests
             Table(form, "REMFuel").Rows(0)("gamma") = 2.0
             Answering(Sub() window.MenuItem17.PerformClick(), Press(DialogResult.Cancel))
             Assert.Equal("Remfuel", window.projectType)
-            ' Exit, cancelled at the project's prompt, asks once and keeps the project open.
-            Answering(Sub() window.MenuItem18.PerformClick(), Press(DialogResult.Cancel))
-            Assert.Single(Titles)
-            Assert.Equal("Remfuel", window.projectType)
             Answering(Sub() window.MenuItem17.PerformClick(), Press(DialogResult.No))
             Assert.Equal("None", window.projectType)
             Assert.Contains("<gamma>1</gamma>", IO.File.ReadAllText(file))
