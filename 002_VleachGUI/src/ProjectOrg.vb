@@ -14,9 +14,9 @@ Public Class ProjectOrg
         MainTREE = mainTR
         ds1 = ds
         Me.load_dataset()
-        ' A first column of "INIT" in the first row marks a first run. The table must hold at
-        ' least one row, or Rows(0) throws.
-        If ds1.Tables(0).Rows(0).Item(0) = "INIT" Then
+        ' A first column of "INIT" in the first row marks a first run. A list that could not be
+        ' read holds no row, and the program starts with no projects.
+        If ds1.Tables(0).Rows.Count > 0 AndAlso ds1.Tables(0).Rows(0).Item(0) = "INIT" Then
             ds1.Tables(0).Clear()
             ds1.AcceptChanges()
             ' addProject appends to pathTree.Nodes(0), so it depends on load_dataset having added
@@ -36,7 +36,7 @@ Public Class ProjectOrg
         Dim fs As Stream = Nothing
 
         Try
-            fs = New FileStream(fr, FileMode.Open)
+            fs = New FileStream(fr, FileMode.Open, FileAccess.Read)
             ' ReadXml merges into existing data, so clearing first keeps rows from doubling when
             ' the file is loaded again.
             ds1.Clear()

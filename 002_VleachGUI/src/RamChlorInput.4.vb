@@ -108,7 +108,7 @@ Partial Public Class RamChlorInput
 
         Dim fs As IO.Stream = Nothing
         Try
-            fs = New IO.FileStream(filename, IO.FileMode.Open)
+            fs = New IO.FileStream(filename, IO.FileMode.Open, IO.FileAccess.Read)
             ' Clear runs only after the file opens, so a missing file leaves the dataset as it
             ' was. A failure to open or read is handed on to the caller, which shows it.
             d.Clear()

@@ -12,7 +12,11 @@ Public Class ParametersTests
     <Fact>
     Public Sub ValuesLoadAndEachRateBoxShowsItsFamilyZoneAndPeriod()
         Using window As VleachGUI.MIDImainAPP = StartWith("Alpha")
-            Dim form As VleachGUI.RamChlorInput = OpenProject(window, 0)
+            ' A project that another program reads is read too.
+            Dim form As VleachGUI.RamChlorInput = Nothing
+            Using reader As New FileStream(ProgramFolder.ProjectFolder("Alpha") & "Alpha.rfl", FileMode.Open, FileAccess.Read, FileShare.Read)
+                Answering(Sub() form = OpenProject(window, 0))
+            End Using
             Assert.Equal("1", form.TextBox56.Text)
             Assert.Equal("21", form.TextBox2.Text)
             For Each row As DataRow In Table(form, "RateConst").Rows

@@ -21,6 +21,14 @@ Public Class ProjectListTests
         saved.ReadXml(Path.Combine(Application.StartupPath, "SystemFiles", "ProjectDir.pds"))
         Assert.Equal(3, saved.Project.Rows.Count)
         Assert.Equal(New Object() {"Remfuel", "Tutorial 1", ProgramFolder.ProjectFolder("Tutorial 1")}, saved.Project.Rows(1).ItemArray)
+        ' A list that another program reads is read, and the failed write says so.
+        Dim list As String = Path.Combine(Application.StartupPath, "SystemFiles", "ProjectDir.pds")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SystemFiles", "ProjectDir.pds"), list, True)
+        Using reader As New FileStream(list, FileMode.Open, FileAccess.Read, FileShare.Read)
+            Answering(Sub() org = New VleachGUI.ProjectOrg(New TreeView, New VleachGUI.XMLSchemaProj1), Press(DialogResult.OK), Press(DialogResult.OK))
+        End Using
+        Application.DoEvents()
+        Assert.Equal(New String() {"Error", "REMFuel"}, Titles.ToArray())
     End Sub
 
     <Fact>
