@@ -11,18 +11,18 @@ Public Class ProjectListTests
 
     <Fact>
     Public Sub FirstRunRegistersTheBundledProjectsAndAsksForARestart()
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SystemFiles", "ProjectDir.pds"), Path.Combine(Application.StartupPath, "SystemFiles", "ProjectDir.pds"), True)
+        Dim list As String = Path.Combine(Application.StartupPath, "SystemFiles", "ProjectDir.pds")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SystemFiles", "ProjectDir.pds"), list, True)
         Dim org As VleachGUI.ProjectOrg = Nothing
         Answering(Sub() org = New VleachGUI.ProjectOrg(New TreeView, New VleachGUI.XMLSchemaProj1), Press(DialogResult.OK))
         Assert.Equal(New String() {"REMFuel"}, Titles.ToArray())
         ' The quit message of Application.Exit would end the next test's first dialog.
         Application.DoEvents()
         Dim saved As New VleachGUI.XMLSchemaProj1
-        saved.ReadXml(Path.Combine(Application.StartupPath, "SystemFiles", "ProjectDir.pds"))
+        saved.ReadXml(list)
         Assert.Equal(3, saved.Project.Rows.Count)
         Assert.Equal(New Object() {"Remfuel", "Tutorial 1", ProgramFolder.ProjectFolder("Tutorial 1")}, saved.Project.Rows(1).ItemArray)
         ' A list that another program reads is read, and the failed write says so.
-        Dim list As String = Path.Combine(Application.StartupPath, "SystemFiles", "ProjectDir.pds")
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SystemFiles", "ProjectDir.pds"), list, True)
         Using reader As New FileStream(list, FileMode.Open, FileAccess.Read, FileShare.Read)
             Answering(Sub() org = New VleachGUI.ProjectOrg(New TreeView, New VleachGUI.XMLSchemaProj1), Press(DialogResult.OK), Press(DialogResult.OK))

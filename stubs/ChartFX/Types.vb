@@ -171,7 +171,7 @@ End Class
 Public Class LegendBox
     Public Property AutoSize As Boolean
     Public Property AutoContourLabels As Boolean
-    Public Property Titles As New List(Of TitleDockable)(New TitleDockable() {New TitleDockable})
+    Public ReadOnly Property Titles As New List(Of TitleDockable)(New TitleDockable() {New TitleDockable})
 End Class
 
 Namespace Borders
