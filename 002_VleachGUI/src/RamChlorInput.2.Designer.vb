@@ -1,8 +1,0 @@
-Partial Class RamChlorInput
-    Inherits System.Windows.Forms.Form
-
-#Region " Windows Form Designer generated code "
-
-#End Region
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class RamChlorInput
-    Inherits System.Windows.Forms.Form
-
-End Class
