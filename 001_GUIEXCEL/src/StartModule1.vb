@@ -25,7 +25,7 @@ Module StartModule1
         Dim wss As Excel.Worksheet
         Dim d As Object
         Dim s As String
-        Dim d3, d2 As Object
+        Dim d2 As Object
         Dim sa() As String
         Dim j As Object
         Dim st As String
@@ -50,7 +50,6 @@ Module StartModule1
                 'get total number of columns
                 d = 0
                 d2 = 1
-                d3 = 1
                 For Each s In sa1
                     ' Splitting on single spaces yields empty parts for repeated spaces, so "1  2"
                     ' gives three parts but two columns.
