@@ -88,24 +88,17 @@ Public Class ProjectOrg
         End Select
     End Sub
     Public Function actRetrievePath() As String
-        Dim path As String
-        path = actPath
-        Return path
+        Return actPath
     End Function
     Public Function actRetrieveName() As String
-        Dim path As String
-        path = actName
-        Return path
+        Return actName
     End Function
     Public Function actRetrieveFlderPath() As String
-        Dim path As String
-        path = actFlderPath
-        Return path
+        Return actFlderPath
     End Function
 
     Public Function retrievePath(ByVal rootIDX As Integer, ByVal itemIDX As Integer) As String
-        Dim pathx As String = Me.pathTree.Nodes(rootIDX).Nodes(itemIDX).Text
-        Return pathx
+        Return Me.pathTree.Nodes(rootIDX).Nodes(itemIDX).Text
     End Function
     Public Sub del(ByVal rootIDX As Integer, ByVal itemIDX As Integer)
         ' Only the pathTree node is removed. The ds1 row and the MainTREE entry stay.

@@ -96,7 +96,7 @@ Public Class RamChlorOutCountour
     End Sub
     Public Sub loadChartData()
         Dim row As XMLSchemaRamChlorOutput1.OutputRow
-        Dim xval, xnum, ynum, xc As Integer
+        Dim ynum, xc As Integer
         Dim YNumSeries As Integer = ListBox2.Items.Count
         Dim XNumSeries As Integer = ListBox4.Items.Count
         Dim maxV As Double = 0.0#
@@ -174,7 +174,7 @@ Public Class RamChlorOutCountour
             ' A VB string compared with Nothing also equals "", so the loop ends at end of file or
             ' at the first blank line.
             Do Until newLine = Nothing And Trim(newLine) = ""
-                carray = newLine.Split(CType(",", Char))
+                carray = newLine.Split(","c)
                 '--------- CHECK FOR ERROR  ---------------
                 If Trim(carray(1)) = "NaN" Then
                     'NOT A NUMBER ERROR
@@ -319,7 +319,7 @@ Public Class RamChlorOutCountour
     Public Sub setSerKey()
         Dim i As Integer
         Try
-            Chart1.RightGap = CType(70, Short)
+            Chart1.RightGap = 70
             For i = 0 To ListBox2.Items.Count - 1
                 ' Series are keyed by their Y values. Failures, such as fewer series than Y
                 ' values, are ignored.
@@ -354,7 +354,7 @@ Public Class RamChlorOutCountour
                 ' The loop reads SkipLines + 1 lines, which skips whole blocks. Example: Z=2, Y=3,
                 ' X=4 and time index 1 gives SkipLines=23, so 24 rows are skipped. At index 0
                 ' SkipLines is -1 and nothing is skipped.
-                SkipLines = ListBox3.Items.Count * ListBox2.Items.Count * ListBox4.Items.Count * CInt(ListBox1.SelectedIndex) - 1
+                SkipLines = ListBox3.Items.Count * ListBox2.Items.Count * ListBox4.Items.Count * ListBox1.SelectedIndex - 1
                 Dim kb As Object
                 For kb = 0 To SkipLines
                     myReader.ReadLine()
@@ -367,7 +367,7 @@ Public Class RamChlorOutCountour
             Dim boolHold As Boolean = False
             ' Ends at end of file or at the first blank line, as in LoadTime.
             Do Until newLine = Nothing And Trim(newLine) = ""
-                carray = newLine.Split(CType(",", Char))
+                carray = newLine.Split(","c)
                 If Trim(carray(0)) = Trim(CStr(ListBox1.SelectedItem)) Then
                     If RadioButton1.Checked = True Then
                         ' Exact Double equality between the file's Z and the selected Z text.
