@@ -66,8 +66,6 @@ Public Class MIDImainAPP
             If mainTR.Nodes(0).IsSelected Then Return
             ' 2. File Path name and open Project if project and model type name in project folder
             If mainTR.SelectedNode.Parent.Text = "REMFuel Projects" Then
-                Dim projPath As String
-                projPath = projOrg.retrievePath(mainTR.SelectedNode.Parent.Index, mainTR.SelectedNode.Index) & mainTR.SelectedNode.Text & ".rfl"
                 ' A project whose .rfl file is gone stays in the list until it is removed by hand.
                 If Not File.Exists(projOrg.retrievePath(mainTR.SelectedNode.Parent.Index, mainTR.SelectedNode.Index) & mainTR.SelectedNode.Text & ".rfl") Then
                     ' Throw warning
@@ -270,7 +268,6 @@ Public Class MIDImainAPP
     ''' the project and opens it.
     ''' </summary>
     Public Sub projNEW(ByVal type As String)
-        Dim projHomePath As String ' Project File
         Dim hostFolderPath As String ' Project Folder
         Dim projFile As String
         Dim projName As String
@@ -296,7 +293,6 @@ Public Class MIDImainAPP
                 ' folder.
                 File.Copy(Application.StartupPath & "\SystemFiles\SysProjStart.rfl", projFile)
 
-                projHomePath = projFile
                 projFile = SaveFileDialog1.FileName.Substring(SaveFileDialog1.FileName.LastIndexOf("\") + 1, (SaveFileDialog1.FileName.LastIndexOf(".")) - SaveFileDialog1.FileName.LastIndexOf("\") - 1)
                 
                 projName = projFile
@@ -384,7 +380,6 @@ Public Class MIDImainAPP
     ''' project and opens the new one.
     ''' </summary>
     Public Sub saveAS()
-        Dim projHomePath As String ' Project File
         Dim hostFolderPath As String ' Project Folder
         Dim projFile As String
         Dim projName As String
@@ -407,7 +402,6 @@ Public Class MIDImainAPP
                 ' The new project file is written before the project is added to the list and
                 ' reopened.
                 RamForm.SaveAS(projFile)
-                projHomePath = projFile
                 projFile = SaveFileDialog1.FileName.Substring(SaveFileDialog1.FileName.LastIndexOf("\") + 1, (SaveFileDialog1.FileName.LastIndexOf(".")) - SaveFileDialog1.FileName.LastIndexOf("\") - 1)
 
                 projName = projFile
@@ -658,8 +652,6 @@ Public Class MIDImainAPP
         fType = fType.Substring(0, fType.LastIndexOf("\") + 1)
 
         'Start NotePad
-        Dim myProc As New System.Diagnostics.Process
-        myProc.EnableRaisingEvents = False
         Dim quote As String = Chr(34) ' Double quote symbol
         fType = quote & fType & FileListBox1.SelectedItem & quote
         Process.Start("NotePad.EXE", fType)
@@ -667,35 +659,35 @@ Public Class MIDImainAPP
 
     Private Sub MenuItem16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem16.Click
         ' Delete Project Directory Associated with node
-        Dim str1 As String
+        Dim projName As String
         Dim result As DialogResult
 
         Try
             ' This throws for the root node, whose Parent is Nothing, so the root can never be
             ' deleted.
-            str1 = mainTR.SelectedNode.Parent.Text
+            projName = mainTR.SelectedNode.Parent.Text
         Catch ex As Exception
             Exit Sub
         End Try
 
-        str1 = mainTR.SelectedNode.Text
-        result = MsgBox("Delete " & str1 & " Project Files", MsgBoxStyle.YesNo, "Project Delete")
+        projName = mainTR.SelectedNode.Text
+        result = MsgBox("Delete " & projName & " Project Files", MsgBoxStyle.YesNo, "Project Delete")
         If result = DialogResult.Yes Then
             Dim datarow As DataRow
             With XmlSchemaProj11
                 For Each datarow In .Tables(0).Rows
-                    If (datarow(1) = str1) AndAlso (datarow(2) = projOrg.retrievePath(mainTR.SelectedNode.Parent.Index, mainTR.SelectedNode.Index)) Then
+                    If (datarow(1) = projName) AndAlso (datarow(2) = projOrg.retrievePath(mainTR.SelectedNode.Parent.Index, mainTR.SelectedNode.Index)) Then
                         ' Delete Folder Associated with Project
-                        Dim str3 As String = datarow(2)
+                        Dim projFolder As String = datarow(2)
                         ' Stored folders end in a backslash, and it is dropped before deleting.
                         ' Example: "C:\P\Site1\" becomes "C:\P\Site1".
-                        str3 = str3.Substring(0, str3.Length - 1)
+                        projFolder = projFolder.Substring(0, projFolder.Length - 1)
                         Try
                             ' The folder is deleted only after the current directory is moved away
                             ' from it. Windows will not delete a directory that is the process's
                             ' current directory.
                             System.IO.Directory.SetCurrentDirectory(System.Windows.Forms.Application.StartupPath)
-                            System.IO.Directory.Delete(str3, True)
+                            System.IO.Directory.Delete(projFolder, True)
                         Catch ex As Exception
                             MsgBox(ex.Message, , "Error")
                         End Try
@@ -741,24 +733,24 @@ Public Class MIDImainAPP
 
     ' Remove project from listing
     Private Sub MenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem20.Click
-        Dim str1 As String
+        Dim projName As String
         Dim result As DialogResult
 
         Try
             ' This throws for the root node, whose Parent is Nothing, so the root can never be
             ' removed.
-            str1 = mainTR.SelectedNode.Parent.Text
+            projName = mainTR.SelectedNode.Parent.Text
         Catch ex As Exception
             Exit Sub
         End Try
 
-        str1 = mainTR.SelectedNode.Text
-        result = MsgBox("Remove " & str1 & " Project from Project Directory", MsgBoxStyle.YesNo, "Remove Project")
+        projName = mainTR.SelectedNode.Text
+        result = MsgBox("Remove " & projName & " Project from Project Directory", MsgBoxStyle.YesNo, "Remove Project")
         If result = DialogResult.Yes Then
             Dim datarow As DataRow
             With XmlSchemaProj11
                 For Each datarow In .Tables(0).Rows
-                    If (datarow(1) = str1) AndAlso (datarow(2) = projOrg.retrievePath(mainTR.SelectedNode.Parent.Index, mainTR.SelectedNode.Index)) Then
+                    If (datarow(1) = projName) AndAlso (datarow(2) = projOrg.retrievePath(mainTR.SelectedNode.Parent.Index, mainTR.SelectedNode.Index)) Then
                         ' Update Project Directory
                         projOrg.del(mainTR.SelectedNode.Parent.Index, mainTR.SelectedNode.Index)
                         datarow.Delete()
@@ -788,8 +780,6 @@ Public Class MIDImainAPP
             fType = fType.Substring(0, fType.LastIndexOf("\") + 1)
             fType = fType & FileListBox1.SelectedItem
             fType = quote & fType & quote
-            Dim myProc As New System.Diagnostics.Process
-            myProc.EnableRaisingEvents = False
             Process.Start("EXCEL", fType)
         Catch ex As Exception
             MsgBox("Error: Unable to create Excel Application", , "Error")
@@ -840,17 +830,15 @@ Public Class MIDImainAPP
             MsgBox("Please Select a Project", , "REMFuel")
             Exit Sub
         End If
-        Dim str1 As String
-        str1 = Label8.Text
-        Process.Start("IEXPLORE.EXE", Chr(34) & str1.TrimEnd("\"c) & Chr(34))
+        Dim projFolder As String
+        projFolder = Label8.Text
+        Process.Start("IEXPLORE.EXE", Chr(34) & projFolder.TrimEnd("\"c) & Chr(34))
     End Sub
 
 
     Private Sub MenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem28.Click
         'show user's manual
-        Dim myProc As New System.Diagnostics.Process
         Try
-            myProc.EnableRaisingEvents = False
             System.Diagnostics.Process.Start(Application.StartupPath & "\UserManuals\REMFuelUserManual.pdf")
         Catch ex As Exception
             MsgBox("Couldn't Start Adobe Reader", , "Error")
@@ -895,9 +883,7 @@ Public Class MIDImainAPP
     End Sub
 
     Private Sub MenuItem4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
-        Dim myProc As New System.Diagnostics.Process
         Try
-            myProc.EnableRaisingEvents = False
             System.Diagnostics.Process.Start(Application.StartupPath & "\REMFuel Help.chm")
         Catch ex As Exception
             MsgBox("Couldn't Start Help File", , "Error")

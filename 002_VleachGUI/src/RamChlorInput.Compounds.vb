@@ -330,30 +330,30 @@ Partial Public Class RamChlorInput
     End Sub
 
     ''' <summary>
-    ''' str1 goes to the nine TB1xx boxes and str2 to the nine TB2xx boxes, a 3 by 3 grid each. Any
-    ''' failure is ignored, so the tooltips may be left partly set.
+    ''' pFamilyTip goes to the nine TB1xx boxes (family P) and dFamilyTip to the nine TB2xx boxes
+    ''' (family D), a 3 by 3 grid each. Any failure is ignored, so the tooltips may be left partly set.
     ''' </summary>
-    Private Sub SetToolTip(ByVal str1 As String, ByVal str2 As String)
+    Private Sub SetToolTip(ByVal pFamilyTip As String, ByVal dFamilyTip As String)
         Try
-            ToolTip1.SetToolTip(TB113, str1)
-            ToolTip1.SetToolTip(TB123, str1)
-            ToolTip1.SetToolTip(TB133, str1)
-            ToolTip1.SetToolTip(TB112, str1)
-            ToolTip1.SetToolTip(TB122, str1)
-            ToolTip1.SetToolTip(TB132, str1)
-            ToolTip1.SetToolTip(TB111, str1)
-            ToolTip1.SetToolTip(TB121, str1)
-            ToolTip1.SetToolTip(TB131, str1)
+            ToolTip1.SetToolTip(TB113, pFamilyTip)
+            ToolTip1.SetToolTip(TB123, pFamilyTip)
+            ToolTip1.SetToolTip(TB133, pFamilyTip)
+            ToolTip1.SetToolTip(TB112, pFamilyTip)
+            ToolTip1.SetToolTip(TB122, pFamilyTip)
+            ToolTip1.SetToolTip(TB132, pFamilyTip)
+            ToolTip1.SetToolTip(TB111, pFamilyTip)
+            ToolTip1.SetToolTip(TB121, pFamilyTip)
+            ToolTip1.SetToolTip(TB131, pFamilyTip)
 
-            ToolTip1.SetToolTip(TB213, str2)
-            ToolTip1.SetToolTip(TB223, str2)
-            ToolTip1.SetToolTip(TB233, str2)
-            ToolTip1.SetToolTip(TB212, str2)
-            ToolTip1.SetToolTip(TB222, str2)
-            ToolTip1.SetToolTip(TB232, str2)
-            ToolTip1.SetToolTip(TB211, str2)
-            ToolTip1.SetToolTip(TB221, str2)
-            ToolTip1.SetToolTip(TB231, str2)
+            ToolTip1.SetToolTip(TB213, dFamilyTip)
+            ToolTip1.SetToolTip(TB223, dFamilyTip)
+            ToolTip1.SetToolTip(TB233, dFamilyTip)
+            ToolTip1.SetToolTip(TB212, dFamilyTip)
+            ToolTip1.SetToolTip(TB222, dFamilyTip)
+            ToolTip1.SetToolTip(TB232, dFamilyTip)
+            ToolTip1.SetToolTip(TB211, dFamilyTip)
+            ToolTip1.SetToolTip(TB221, dFamilyTip)
+            ToolTip1.SetToolTip(TB231, dFamilyTip)
 
         Catch ex As Exception
 

@@ -126,28 +126,25 @@ Partial Public Class RamChlorInput
         ' Slot 0 holds the time and slots 1 to 8 hold the values. A line with more than eight
         ' values throws and is reported instead of added.
         Dim recarray(8)
-        Dim jj
         Dim ReachString As String = projOrg.actFlderPath & "risk.out"
         Dim R As IO.Stream = New IO.FileStream(ReachString, IO.FileMode.Open, IO.FileAccess.Read)
         Dim ReachReader As New IO.StreamReader(R)
-        Dim str1 As String = ReachReader.ReadLine
-        jj = 0
+        Dim newLine As String = ReachReader.ReadLine
         ' VB treats an empty string as equal to Nothing, so reading stops at the first empty line
         ' as well as at end of file. A line of only spaces does not stop it.
-        Do Until str1 = Nothing And Trim(str1) = ""
+        Do Until newLine = Nothing And Trim(newLine) = ""
             Try
-                jj = jj + 1
-                Line = str1.Split("=")
+                Line = newLine.Split("=")
                 If Trim(Line(0)) = "variables" Then
-                    str1 = ReachReader.ReadLine
+                    newLine = ReachReader.ReadLine
                     ' The time is taken from characters 10 to 29 of the line after "variables", so
                     ' that line must be at least 29 characters long. Every following data row gets
                     ' this time in column 0 until the next "variables" block.
-                    row(0) = CDbl(str1.Substring(9, 20))
+                    row(0) = CDbl(newLine.Substring(9, 20))
                     XmlSchemaRamChlorOutput11.Tables("OutTime").Rows.Add(row)
                 Else
                     Try
-                        Dim mystring() As String = str1.Split(" ")
+                        Dim mystring() As String = newLine.Split(" ")
                         Dim column = 1
                         recarray(0) = row(0)
                         For Each IonS In mystring
@@ -161,7 +158,7 @@ Partial Public Class RamChlorInput
                         MsgBox(ex.Message, MsgBoxStyle.OkOnly, "File Load Error")
                     End Try
                 End If
-                str1 = ReachReader.ReadLine
+                newLine = ReachReader.ReadLine
             Catch IOex As Exception
                 MsgBox(IOex.Message)
             End Try

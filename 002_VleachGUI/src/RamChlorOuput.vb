@@ -220,13 +220,13 @@ Public Class RamChlorOuput
             fileName = projorg.actFlderPath & "variables.var"
             fResults = New FileStream(fileName, FileMode.Open, FileAccess.Read)
             rResults = New StreamReader(fResults)
-            Dim str3, str4, str2() As String
-            str4 = rResults.ReadLine
-            While Not str4 = Nothing Or Not Trim(str4) = ""
-                str2 = str4.Split(",")
+            Dim key, newLine, carray() As String
+            newLine = rResults.ReadLine
+            While Not newLine = Nothing Or Not Trim(newLine) = ""
+                carray = newLine.Split(",")
                 ' A NaN value hides the whole view and stops the load, leaving the lists partly
                 ' filled.
-                If Trim(str2(1)) = "NaN" Then
+                If Trim(carray(1)) = "NaN" Then
                     MsgBox("Please Check Input Parameters - Run Model to Fix Output File Errors", MsgBoxStyle.OKOnly, "Not A Number - Error")
                     Chart1.Visible = False
                     TabControl1.Visible = False
@@ -238,20 +238,20 @@ Public Class RamChlorOuput
                     fResults.Close()
                     Exit Sub
                 End If
-                str3 = str2(0)
+                key = carray(0)
                 ' Each line is "key,value". T fills the time list, X fills ListBox4, Y fills
                 ' ListBox2 and Z fills ListBox3. The counts are used by the row skip in LoadOuput.
-                Select Case str3
+                Select Case key
                     Case "T"
-                        ListBox1.Items.Add(str2(1))
+                        ListBox1.Items.Add(carray(1))
                     Case "X"
-                        ListBox4.Items.Add(str2(1))
+                        ListBox4.Items.Add(carray(1))
                     Case "Y"
-                        ListBox2.Items.Add(str2(1))
+                        ListBox2.Items.Add(carray(1))
                     Case "Z"
-                        ListBox3.Items.Add(str2(1))
+                        ListBox3.Items.Add(carray(1))
                 End Select
-                str4 = rResults.ReadLine
+                newLine = rResults.ReadLine
             End While
             rResults.Close()
             fResults.Close()
@@ -304,18 +304,13 @@ Public Class RamChlorOuput
         Dim fResults As Stream
         Dim rResults As StreamReader
         Try
-            Dim MOL() As Object
-            Dim curStr As String
-            ReDim MOL(8)
             fileName = projorg.actFlderPath & fileName & ".csv"
             ' Open File for reading
             fResults = New FileStream(fileName, FileMode.Open, FileAccess.Read)
             rResults = New StreamReader(fResults)
 
-            Dim str2 As String
-            str2 = rResults.ReadLine 'skip it time
-            Dim tot As Object = 0
-            Dim myNew(8) As Object
+            Dim newLine As String
+            newLine = rResults.ReadLine 'skip it time
             If RadioButton3.Checked = False Then
                 If RadioButton1.Checked Then
                     ' Each time block holds Z count * Y count * X count rows, so this skips every
@@ -325,18 +320,18 @@ Public Class RamChlorOuput
                     For i As Object = 0 To (ListBox3.Items.Count * ListBox2.Items.Count * ListBox4.Items.Count * ListBox1.SelectedIndex) - 1
                         rResults.ReadLine() ' jump data not used
                     Next
-                    str2 = rResults.ReadLine
+                    newLine = rResults.ReadLine
                 Else
-                    str2 = rResults.ReadLine
+                    newLine = rResults.ReadLine
                 End If
             End If
 
             Dim flag As Boolean = False
-            While Not str2 = Nothing Or Not Trim(str2) = ""
+            While Not newLine = Nothing Or Not Trim(newLine) = ""
                 Dim MRV() As String
                 ' The last character of every line is dropped before splitting, so each line must
                 ' end with one extra character.
-                Dim kl As String = str2.Remove(str2.Length - 1, 1)
+                Dim kl As String = newLine.Remove(newLine.Length - 1, 1)
                 MRV = kl.Split(",")
                 If Trim(MRV(0)) = Trim(ListBox1.SelectedItem) Then
                     If RadioButton3.Checked Then
@@ -392,7 +387,7 @@ Public Class RamChlorOuput
                     If flag Then Exit While 'Done with data
 
                 End If
-                str2 = rResults.ReadLine
+                newLine = rResults.ReadLine
             End While
             rResults.Close()
             fResults.Close()
