@@ -652,7 +652,7 @@ Public Class MIDImainAPP
         fType = fType.Substring(0, fType.LastIndexOf("\") + 1)
 
         'Start NotePad
-        Dim quote As String = Chr(34) ' Double quote symbol
+        Dim quote As String = ControlChars.Quote
         fType = quote & fType & FileListBox1.SelectedItem & quote
         Process.Start("NotePad.EXE", fType)
     End Sub
@@ -775,7 +775,7 @@ Public Class MIDImainAPP
     Private Sub MenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem25.Click
         ' Open in EXCEL
         Try
-            Dim quote As String = Chr(34) ' Double quote symbol
+            Dim quote As String = ControlChars.Quote
             Dim fType As String = projOrg.actRetrievePath()
             fType = fType.Substring(0, fType.LastIndexOf("\") + 1)
             fType = fType & FileListBox1.SelectedItem
@@ -798,7 +798,7 @@ Public Class MIDImainAPP
 
         End Select
         ' Quoted and without the closing backslash, which Mono's argument parser takes for an escape.
-        Process.Start("IEXPLORE.EXE", Chr(34) & folderPath.TrimEnd("\"c) & Chr(34))
+        Process.Start("IEXPLORE.EXE", ControlChars.Quote & folderPath.TrimEnd("\"c) & ControlChars.Quote)
     End Sub
 
     Private Sub mainTR_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles mainTR.AfterSelect
@@ -832,7 +832,7 @@ Public Class MIDImainAPP
         End If
         Dim projFolder As String
         projFolder = Label8.Text
-        Process.Start("IEXPLORE.EXE", Chr(34) & projFolder.TrimEnd("\"c) & Chr(34))
+        Process.Start("IEXPLORE.EXE", ControlChars.Quote & projFolder.TrimEnd("\"c) & ControlChars.Quote)
     End Sub
 
 

@@ -245,17 +245,17 @@ Partial Public Class RamChlorInput
             [REM] = CType(.Rows(0), XMLSchemaRemFuelINIT.REMFuelRow)
             ' T1 may equal T2, but the time periods and the distances must be strictly increasing.
             If [REM].t1 > [REM].t2 Then
-                tMsg = tMsg & Chr(13) & " Remediation Start Time (T1) must be smaller than " & "Remediation End Time (T2)" & Chr(13)
+                tMsg = tMsg & ControlChars.Cr & " Remediation Start Time (T1) must be smaller than " & "Remediation End Time (T2)" & ControlChars.Cr
                 msgCount = msgCount + 1
                 ErrFlag = True
             End If
             If [REM].tPlume1 >= [REM].tPlume2 Then
-                tMsg = tMsg & Chr(13) & " Time Period 1 must be smaller than Time Period 2" & Chr(13)
+                tMsg = tMsg & ControlChars.Cr & " Time Period 1 must be smaller than Time Period 2" & ControlChars.Cr
                 ErrFlag = True
                 msgCount = msgCount + 1
             End If
             If [REM].distZoneX1 >= [REM].DistZoneX2 Then
-                tMsg = tMsg & Chr(13) & " Distance X1 must be smaller than Distance X2" & Chr(13)
+                tMsg = tMsg & ControlChars.Cr & " Distance X1 must be smaller than Distance X2" & ControlChars.Cr
                 ErrFlag = True
                 msgCount = msgCount + 1
             End If
@@ -265,17 +265,17 @@ Partial Public Class RamChlorInput
              XMLSchemaRemFuelINIT.CompoundDataTable)
             For Each Compound In .Rows
                 If Compound.czero <= 0 Then
-                    tMsg = tMsg & Chr(13) & "Component " & Compound.Name & " - Initial Concentration " & "must be greater than zero" & Chr(13)
+                    tMsg = tMsg & ControlChars.Cr & "Component " & Compound.Name & " - Initial Concentration " & "must be greater than zero" & ControlChars.Cr
                     msgCount = msgCount + 1
                     ErrFlag = True
                 End If
                 If Compound.tzeromass <= 0 Then
-                    tMsg = tMsg & Chr(13) & "Component " & Compound.Name & " - Initial Mass " & "must be greater than zero" & Chr(13)
+                    tMsg = tMsg & ControlChars.Cr & "Component " & Compound.Name & " - Initial Mass " & "must be greater than zero" & ControlChars.Cr
                     msgCount = msgCount + 1
                     ErrFlag = True
                 End If
                 If Compound.retard <= 0 Then
-                    tMsg = tMsg & Chr(13) & "Component " & Compound.Name & " - Retardation Factor " & "must be greater than zero" & Chr(13)
+                    tMsg = tMsg & ControlChars.Cr & "Component " & Compound.Name & " - Retardation Factor " & "must be greater than zero" & ControlChars.Cr
                     msgCount = msgCount + 1
                     ErrFlag = True
                 End If
@@ -284,8 +284,8 @@ Partial Public Class RamChlorInput
 
         If ErrFlag = True Then
             ' The header counts every failed check, for example "2 Input Parameter Error(s)".
-            ' Chr(13) breaks lines in the message box.
-            tMsg = msgCount & " Input Parameter Error(s)" & Chr(13) & "----------------------------------" & Chr(13) & tMsg
+            ' ControlChars.Cr breaks lines in the message box.
+            tMsg = msgCount & " Input Parameter Error(s)" & ControlChars.Cr & "----------------------------------" & ControlChars.Cr & tMsg
             MsgBox(tMsg, MsgBoxStyle.Critical, "Source Zone Input Parameters")
         End If
         ' True means errors were found and the run must stop.
@@ -317,7 +317,7 @@ Partial Public Class RamChlorInput
         file = projOrg.actFlderPath & "\" & projOrg.actName & ".BAT"
         ' The UI thread blocks until the batch exits. The completion message appears whatever the
         ' solver's result.
-        Process.Start("cmd", "/c " & Chr(34) & file & Chr(34)).WaitForExit()
+        Process.Start("cmd", "/c " & ControlChars.Quote & file & ControlChars.Quote).WaitForExit()
         MsgBox("REMFuel Model Simulation has completed", MsgBoxStyle.OkOnly, "REMChlor Model")
 
     End Sub
