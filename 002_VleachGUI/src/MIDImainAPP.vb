@@ -584,20 +584,20 @@ Public Class MIDImainAPP
  
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
         ' create new file and add it to the list of projects
-        Dim projLokControl As New VleachGUI.NewProject(projOrg.getDataset)
+        Dim newProjectForm As New VleachGUI.NewProject(projOrg.getDataset)
         ' Add to ListBox if OK result
-        If projLokControl.ShowDialog = DialogResult.OK Then
+        If newProjectForm.ShowDialog = DialogResult.OK Then
             ' When RadioButton2 is checked, the .rfl is copied from the file named by TextBox4 and
             ' TextBox3; otherwise it is copied from the SysProjStart.rfl template. TextBox2.Text
             ' is joined directly to the file name, so it has to end in a backslash. An existing
             ' target file is overwritten.
-            If projLokControl.RadioButton2.Checked Then
+            If newProjectForm.RadioButton2.Checked Then
                 Try
-                    Directory.CreateDirectory(projLokControl.TextBox2.Text)
-                    File.Copy(projLokControl.TextBox4.Text & projLokControl.TextBox3.Text & ".rfl", projLokControl.TextBox2.Text & projLokControl.TextBox1.Text & ".rfl", True)
+                    Directory.CreateDirectory(newProjectForm.TextBox2.Text)
+                    File.Copy(newProjectForm.TextBox4.Text & newProjectForm.TextBox3.Text & ".rfl", newProjectForm.TextBox2.Text & newProjectForm.TextBox1.Text & ".rfl", True)
                     Dim projNode As TreeNode
-                    projNode = mainTR.Nodes(0).Nodes.Add(projLokControl.TextBox1.Text)
-                    projOrg.addProject(projLokControl.TextBox2.Text, projLokControl.TextBox1.Text, "Remfuel")
+                    projNode = mainTR.Nodes(0).Nodes.Add(newProjectForm.TextBox1.Text)
+                    projOrg.addProject(newProjectForm.TextBox2.Text, newProjectForm.TextBox1.Text, "Remfuel")
                     mainTR.SelectedNode = projNode
                     OpenProjNew(projNode, "Remfuel")
                 Catch ex As Exception
@@ -605,11 +605,11 @@ Public Class MIDImainAPP
                 End Try
             Else
                 Try
-                    Directory.CreateDirectory(projLokControl.TextBox2.Text)
-                    File.Copy(Application.StartupPath & "\SystemFiles\SysProjStart.rfl", projLokControl.TextBox2.Text & projLokControl.TextBox1.Text & ".rfl", True)
+                    Directory.CreateDirectory(newProjectForm.TextBox2.Text)
+                    File.Copy(Application.StartupPath & "\SystemFiles\SysProjStart.rfl", newProjectForm.TextBox2.Text & newProjectForm.TextBox1.Text & ".rfl", True)
                     Dim projNode As TreeNode
-                    projNode = mainTR.Nodes(0).Nodes.Add(projLokControl.TextBox1.Text)
-                    projOrg.addProject(projLokControl.TextBox2.Text, projLokControl.TextBox1.Text, "Remfuel")
+                    projNode = mainTR.Nodes(0).Nodes.Add(newProjectForm.TextBox1.Text)
+                    projOrg.addProject(newProjectForm.TextBox2.Text, newProjectForm.TextBox1.Text, "Remfuel")
                     mainTR.SelectedNode = projNode
                     OpenProjNew(projNode, "Remfuel")
                 Catch ex As Exception
@@ -645,16 +645,16 @@ Public Class MIDImainAPP
     Private Sub MenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem15.Click
         ' Any failure here is ignored and Notepad simply does not open.
         On Error Resume Next
-        ' Build Application File Type
-        Dim fType As String = projOrg.actRetrievePath()
+        ' Build the file's path
+        Dim filePath As String = projOrg.actRetrievePath()
         ' Everything up to and including the last backslash is kept. The quotes keep a path with
         ' spaces as one argument.
-        fType = fType.Substring(0, fType.LastIndexOf("\") + 1)
+        filePath = filePath.Substring(0, filePath.LastIndexOf("\") + 1)
 
         'Start NotePad
         Dim quote As String = ControlChars.Quote
-        fType = quote & fType & FileListBox1.SelectedItem & quote
-        Process.Start("NotePad.EXE", fType)
+        filePath = quote & filePath & FileListBox1.SelectedItem & quote
+        Process.Start("NotePad.EXE", filePath)
     End Sub
 
     Private Sub MenuItem16_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem16.Click
@@ -776,11 +776,11 @@ Public Class MIDImainAPP
         ' Open in EXCEL
         Try
             Dim quote As String = ControlChars.Quote
-            Dim fType As String = projOrg.actRetrievePath()
-            fType = fType.Substring(0, fType.LastIndexOf("\") + 1)
-            fType = fType & FileListBox1.SelectedItem
-            fType = quote & fType & quote
-            Process.Start("EXCEL", fType)
+            Dim filePath As String = projOrg.actRetrievePath()
+            filePath = filePath.Substring(0, filePath.LastIndexOf("\") + 1)
+            filePath = filePath & FileListBox1.SelectedItem
+            filePath = quote & filePath & quote
+            Process.Start("EXCEL", filePath)
         Catch ex As Exception
             MsgBox("Error: Unable to create Excel Application", , "Error")
         End Try
