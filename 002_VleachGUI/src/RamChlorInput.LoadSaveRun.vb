@@ -347,8 +347,9 @@ Partial Public Class RamChlorInput
         If senders = "Me" Then
             senders = "Me1"
             e.Cancel = True
-            ' Handed on after this close returns: Mono's close box still uses the form.
-            mdiForm.BeginInvoke(New MethodInvoker(AddressOf mdiForm.closeproject))
+            ' Handed on after this close returns: Mono's close box still uses the form. When the
+            ' main window is closing, its own Closing handler closes the project instead.
+            mdiForm.BeginInvoke(New MethodInvoker(Sub() If Not mdiForm.closeFlag Then mdiForm.closeproject()))
             Exit Sub
         End If
     End Sub

@@ -177,6 +177,22 @@ Public Class ParametersTests
                           End While
                       End Sub, Press(DialogResult.No))
             Assert.Equal("None", window.projectType)
+            ' Closing the main window asks once, drops the change on No and closes the program.
+            form = OpenProject(window, 0)
+            Table(form, "REMFuel").Rows(0)("gamma") = 6.0
+            Dim asking As Integer
+            Answering(Sub()
+                          window.Close()
+                          While Not window.IsDisposed
+                              Application.DoEvents()
+                          End While
+                      End Sub, Sub(f)
+                                   asking = Application.OpenForms.OfType(Of VleachGUI.Close)().Count()
+                                   f.DialogResult = DialogResult.No
+                               End Sub)
+            Application.DoEvents()
+            Assert.Equal(1, asking)
+            Assert.Contains("<gamma>3</gamma>", IO.File.ReadAllText(file))
         End Using
     End Sub
 
